@@ -30,7 +30,7 @@ Partial Class FastFood
         Me.lblpizza = New System.Windows.Forms.Label()
         Me.lblfries = New System.Windows.Forms.Label()
         Me.lblhotdog = New System.Windows.Forms.Label()
-        Me.Label3 = New System.Windows.Forms.Label()
+        Me.lblpopcorn = New System.Windows.Forms.Label()
         Me.lblwater = New System.Windows.Forms.Label()
         Me.lblcoffee = New System.Windows.Forms.Label()
         Me.btnsandwichminus = New System.Windows.Forms.Button()
@@ -126,15 +126,15 @@ Partial Class FastFood
         Me.lblhotdog.TabIndex = 5
         Me.lblhotdog.Text = "HotDog - 5000IQD"
         '
-        'Label3
+        'lblpopcorn
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(19, 401)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(122, 16)
-        Me.Label3.TabIndex = 6
-        Me.Label3.Text = "PopCorn - 1000IQD"
+        Me.lblpopcorn.AutoSize = True
+        Me.lblpopcorn.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblpopcorn.Location = New System.Drawing.Point(19, 401)
+        Me.lblpopcorn.Name = "lblpopcorn"
+        Me.lblpopcorn.Size = New System.Drawing.Size(122, 16)
+        Me.lblpopcorn.TabIndex = 6
+        Me.lblpopcorn.Text = "PopCorn - 1000IQD"
         '
         'lblwater
         '
@@ -479,7 +479,7 @@ Partial Class FastFood
         Me.Controls.Add(Me.btnsandwichminus)
         Me.Controls.Add(Me.lblcoffee)
         Me.Controls.Add(Me.lblwater)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lblpopcorn)
         Me.Controls.Add(Me.lblhotdog)
         Me.Controls.Add(Me.lblfries)
         Me.Controls.Add(Me.lblpizza)
@@ -501,7 +501,7 @@ Partial Class FastFood
     Friend WithEvents lblpizza As System.Windows.Forms.Label
     Friend WithEvents lblfries As System.Windows.Forms.Label
     Friend WithEvents lblhotdog As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblpopcorn As System.Windows.Forms.Label
     Friend WithEvents lblwater As System.Windows.Forms.Label
     Friend WithEvents lblcoffee As System.Windows.Forms.Label
     Friend WithEvents btnsandwichminus As System.Windows.Forms.Button
