@@ -5,11 +5,11 @@
 Public Class FastFood
     Dim sandwich, burger, pizza, fries, hotdog, popcorn, water, coffee As Decimal
     Dim total As String
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FastFood_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles lblheader.Click
+    Private Sub lblheader_Click(sender As Object, e As EventArgs) Handles lblheader.Click
 
     End Sub
 
@@ -163,7 +163,7 @@ Public Class FastFood
                 MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub ToolTip1_Popup(ByVal sender As Object, ByVal e As PopupEventArgs) Handles tlttip.Popup
+    Private Sub tlttip_Popup(ByVal sender As Object, ByVal e As PopupEventArgs) Handles tlttip.Popup
 
     End Sub
 End Class
