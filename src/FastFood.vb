@@ -112,28 +112,28 @@ Public Class FastFood
 
     Private Sub btnplace_Click(sender As Object, e As EventArgs) Handles btnplace.Click
         ' Unit prices match the item labels. For example, 2 sandwiches give 2 * 3000 = 6000.
-        sandwich = CDec(txtboxsandwich.Text * 3000)
-        burger = CDec(txtboxburger.Text * 4500)
-        pizza = CDec(txtboxpizza.Text * 6000)
-        fries = CDec(txtboxfries.Text * 2000)
-        hotdog = CDec(txtboxhotdog.Text * 5000)
-        popcorn = CDec(txtboxpopcorn.Text * 1000)
-        water = CDec(txtboxwater.Text * 500)
-        coffee = CDec(txtboxcoffee.Text * 1000)
+        sandwich = txtboxsandwich.Text * 3000
+        burger = txtboxburger.Text * 4500
+        pizza = txtboxpizza.Text * 6000
+        fries = txtboxfries.Text * 2000
+        hotdog = txtboxhotdog.Text * 5000
+        popcorn = txtboxpopcorn.Text * 1000
+        water = txtboxwater.Text * 500
+        coffee = txtboxcoffee.Text * 1000
         ' The "0" format drops decimals. For example, 2 sandwiches and 1 water show "6500 IQD".
         txtboxtotal.Text = Format(sandwich + burger + pizza + fries + hotdog + popcorn + water + coffee, "0") & " IQD"
     End Sub
 
     Private Sub btnclear_Click(sender As Object, e As EventArgs) Handles btnclear.Click
-        txtboxsandwich.Text = CStr(0)
-        txtboxburger.Text = CStr(0)
-        txtboxpizza.Text = CStr(0)
-        txtboxfries.Text = CStr(0)
-        txtboxhotdog.Text = CStr(0)
-        txtboxpopcorn.Text = CStr(0)
-        txtboxwater.Text = CStr(0)
-        txtboxcoffee.Text = CStr(0)
-        txtboxtotal.Text = CStr(0)
+        txtboxsandwich.Text = "0"
+        txtboxburger.Text = "0"
+        txtboxpizza.Text = "0"
+        txtboxfries.Text = "0"
+        txtboxhotdog.Text = "0"
+        txtboxpopcorn.Text = "0"
+        txtboxwater.Text = "0"
+        txtboxcoffee.Text = "0"
+        txtboxtotal.Text = "0"
         ' Setting a Decimal to Nothing makes it 0, so a receipt shown after clearing lists 0 for
         ' every item.
         sandwich = Nothing
@@ -144,22 +144,22 @@ Public Class FastFood
         popcorn = Nothing
         water = Nothing
         coffee = Nothing
-        total = CStr(0)
+        total = "0"
     End Sub
 
     Private Sub btnreceipt_Click(sender As Object, e As EventArgs) Handles btnreceipt.Click
         ' The receipt uses the line totals and total from the last Place Order. Quantities changed
         ' since then are not reflected.
         total = txtboxtotal.Text
-        MessageBox.Show("Sandwiches: " & CStr(sandwich) _
-                & " IQD" & vbCrLf & "Burgers: " & CStr(burger) _
-                & " IQD" & vbCrLf & "Pizzas: " & CStr(pizza) _
-                & " IQD" & vbCrLf & "Fries: " & CStr(fries) _
-                & " IQD" & vbCrLf & "HotDogs: " & CStr(hotdog) _
-                & " IQD" & vbCrLf & "Popcorns: " & CStr(popcorn) _
-                & " IQD" & vbCrLf & "Water: " & CStr(water) _
-                & " IQD" & vbCrLf & "Coffee: " & CStr(coffee) _
-                & " IQD" & vbCrLf & "Total Costs: " & CStr(total), "Receipt",
+        MessageBox.Show("Sandwiches: " & sandwich _
+                & " IQD" & vbCrLf & "Burgers: " & burger _
+                & " IQD" & vbCrLf & "Pizzas: " & pizza _
+                & " IQD" & vbCrLf & "Fries: " & fries _
+                & " IQD" & vbCrLf & "HotDogs: " & hotdog _
+                & " IQD" & vbCrLf & "Popcorns: " & popcorn _
+                & " IQD" & vbCrLf & "Water: " & water _
+                & " IQD" & vbCrLf & "Coffee: " & coffee _
+                & " IQD" & vbCrLf & "Total Costs: " & total, "Receipt",
                 MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
