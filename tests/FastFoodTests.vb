@@ -48,17 +48,10 @@ Public Class FastFoodTests
     End Function
 
     <Fact>
-    Sub PlusRaisesEachQuantity()
+    Sub PlusAndMinusChangeEachQuantityAndStopAtZero()
         For Each item In Items
             Click("btn" & item & "plus", 2)
             Assert.Equal("2", Box(item))
-        Next
-    End Sub
-
-    <Fact>
-    Sub MinusLowersEachQuantityAndStopsAtZero()
-        For Each item In Items
-            Click("btn" & item & "plus", 2)
             Click("btn" & item & "minus")
             Assert.Equal("1", Box(item))
             Click("btn" & item & "minus", 2)
